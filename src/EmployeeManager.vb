@@ -399,7 +399,7 @@ Public Class EmployeeManager
             postListDataBox.Rows.Add()
             postListDataBox.Rows(n).Cells(0).Value = p.postName
         Next
-        postListDataBox.CurrentCell = postListDataBox.Item(1, 0)
+        postListDataBox.CurrentCell = postListDataBox.Item(0, 0)
     End Sub
 
     Public Sub refreshPostsListBoxByDate(d As DateTime)
@@ -616,6 +616,13 @@ Public Class EmployeeManager
         ' loop here that reads these grids.
         For n As Integer = 0 To (grid.RowCount - 2)
             Dim row As DataGridViewRow = grid.Rows(n)
+            ' Empty fields are refused first, so the start and end cells read below hold a value.
+            For i As Integer = 0 To (numOfCheckedCols - 1)
+                If row.Cells(i).Value Is Nothing Then
+                    MsgBox("Please enter a value in each field", MsgBoxStyle.Critical)
+                    Return False
+                End If
+            Next
             ' An untouched overnight cell holds Nothing, which is treated as not overnight.
             If row.Cells(overnightCol).Value Is Nothing Then
                 row.Cells(overnightCol).Value = "False"
@@ -634,30 +641,18 @@ Public Class EmployeeManager
                 row.Cells(overnightCol).Value = "False"
             End If
 
-            For i As Integer = 0 To (numOfCheckedCols - 1)
-                If row.Cells(i).Value Is Nothing Then
-                    MsgBox("Please enter a value in each field", MsgBoxStyle.Critical)
-                    Return False
-                End If
-            Next
-
         Next
         ' This check reads columns 0 and 1 as start and end, whatever startTimeCol and endTimeCol
-        ' say. Each earlier row is kept as its "SSEE" string.
+        ' say. Each earlier row is kept as its "SSEE" string, beside its column 3: the day in the
+        ' weekly grid, the date in the dated grid. Only rows on the same day can overlap.
         Dim cell As New ArrayList
         Dim day As New ArrayList
         For n As Integer = 0 To (grid.RowCount - 2)
             Dim row As DataGridViewRow = grid.Rows(n)
-            For Each cellS As String In cell
-                If hourIsOverLapped(cellS, row.Cells(0).Value.ToString().Substring(0, 2) & row.Cells(1).Value.ToString().Substring(0, 2)) Then
-                    ' Five checked columns means the weekly grid, where column 3 holds the day.
-                    ' There an overlap is reported only when some earlier row has this row's day.
-                    ' For dated shifts the date is not compared, so any overlap between rows
-                    ' fails.
+            For k As Integer = 0 To cell.Count - 1
+                If day(k) = row.Cells(3).Value.ToString() AndAlso hourIsOverLapped(cell(k), row.Cells(0).Value.ToString().Substring(0, 2) & row.Cells(1).Value.ToString().Substring(0, 2)) Then
+                    ' Five checked columns means the weekly grid.
                     If numOfCheckedCols = 5 Then
-                        If Not day.Contains(row.Cells(3).Value.ToString()) Then
-                            Continue For
-                        End If
                         MsgBox("Two of your shifts overlap, please correct this mistake and try again.", MsgBoxStyle.Critical)
                         Return False
                     Else
@@ -668,9 +663,7 @@ Public Class EmployeeManager
             Next
 
             cell.Add(row.Cells(0).Value.ToString().Substring(0, 2) & row.Cells(1).Value.ToString().Substring(0, 2))
-            If numOfCheckedCols = 5 Then
-                day.Add(row.Cells(3).Value.ToString())
-            End If
+            day.Add(row.Cells(3).Value.ToString())
 
         Next
         Return True

@@ -29,6 +29,8 @@ Partial Public Class Form1
         Dim F As New Manage_Scheduled_Events_for_Date(EM.employees(grdScheduleView.CurrentRow.Index), MonthCalendar1.SelectionRange.Start)
 
         F.ShowDialog()
+        ' The dialog may have changed the day's shifts and notes.
+        showScheduleOfSelectedDate()
 
     End Sub
     Private Sub cmdPrint_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdPrint.Click
@@ -121,12 +123,12 @@ Partial Public Class Form1
         End If
 
     End Sub
-    Private Sub lblPosts_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub lblPosts_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblPosts.Click
 
         Dim F As New frmManagePosts
         F.ShowDialog()
     End Sub
-    Private Sub lstPosts_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub lstPosts_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lstPosts.SelectedIndexChanged
         ' Needs a selected item; a cleared selection makes ToString fail on Nothing.
         EM.refreshPostsView(MonthCalendar3.SelectionStart, lstPosts.SelectedItem.ToString)
     End Sub
@@ -142,7 +144,7 @@ Partial Public Class Form1
             EM.refreshPostsView(e.Start, lstPosts.SelectedItem.ToString)
         End If
     End Sub
-    Private Sub cmdNotes_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cmdNotes_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdNotes.Click
         Dim F As New notesForm
         F.refreshNotes(MonthCalendar1.SelectionStart)
         F.ShowDialog()
@@ -217,5 +219,76 @@ Partial Public Class Form1
     End Sub
     Private Sub grdScheduleView_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles grdScheduleView.MouseEnter
         editScheduleStatus()
+    End Sub
+    ''' <summary>
+    ''' Hands EM the controls that it fills, loads the data folder and opens in the Employee View.
+    ''' </summary>
+    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        EM.employeeListBox = lstEmployees
+        EM.regularScheduleListbox = lstRegularSchedule
+        EM.scheduledEventsListBox = lstScheduledEvents
+        EM.postsListBox = lstPosts
+        EM.mainScheduleViewDataBox = grdScheduleView
+        EM.postViewDataBox = grdPostView
+        EM.loadEmployees()
+        EM.loadPosts()
+        EM.refreshEmployees()
+        ToolStripButton1_Click(ToolStripButton1, EventArgs.Empty)
+        ' Under Mono the hidden menu strip still takes a row of the tool strip panel, and the
+        ' toolbar's row is then laid under the views.
+        ToolStripContainer1.TopToolStripPanel.Controls.Remove(MenuStrip1)
+    End Sub
+    ''' <summary>
+    ''' Switches to the employee view, as ToolStripButton3_Click does to the posts view.
+    ''' </summary>
+    Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
+        cntScheduleView.Visible = False
+        cntScheduleView.Dock = DockStyle.None
+        cntPostView.Visible = False
+        cntPostView.Dock = DockStyle.None
+        cntEmployeeView.Visible = True
+        cntEmployeeView.Dock = DockStyle.Fill
+        cmdPrint.Enabled = False
+        cmdNotes.Enabled = False
+    End Sub
+    ''' <summary>
+    ''' Switches to the schedule view; Print and Notes act on its date.
+    ''' </summary>
+    Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton2.Click
+        cntEmployeeView.Visible = False
+        cntEmployeeView.Dock = DockStyle.None
+        cntPostView.Visible = False
+        cntPostView.Dock = DockStyle.None
+        cntScheduleView.Visible = True
+        cntScheduleView.Dock = DockStyle.Fill
+        cmdPrint.Enabled = True
+        cmdNotes.Enabled = True
+        showScheduleOfSelectedDate()
+    End Sub
+    Private Sub showScheduleOfSelectedDate()
+        MonthCalendar1_DateChanged(MonthCalendar1, New DateRangeEventArgs(MonthCalendar1.SelectionStart, MonthCalendar1.SelectionEnd))
+    End Sub
+    Private Sub lstEmployees_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lstEmployees.SelectedIndexChanged
+        ' Refilling the list clears the selection.
+        If lstEmployees.SelectedIndex < 0 Then Return
+        EM.currentEmpolyee = EM.employees(lstEmployees.SelectedIndex)
+        EM.refreshRegularScheduleList()
+        EM.refreshScheduledEventsListBox()
+    End Sub
+    Private Sub lblLeftPanelTitle_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblLeftPanelTitle.Click
+        Dim F As New frmManageEmployees
+        F.ShowDialog()
+    End Sub
+    Private Sub editRegularSchedule()
+        If lstEmployees.SelectedIndex < 0 Then Return
+        Dim F As New frmManageRegularSchedule
+        F.ShowDialog()
+        EM.refreshRegularScheduleList()
+    End Sub
+    Private Sub editScheduledEvents()
+        If lstEmployees.SelectedIndex < 0 Then Return
+        Dim F As New frmManageScheduledEvents
+        F.ShowDialog()
+        EM.refreshScheduledEventsListBox()
     End Sub
 End Class

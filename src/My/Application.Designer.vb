@@ -1,0 +1,23 @@
+Namespace My
+
+    ' The compiler supplies the rest of MyApplication and its Sub Main (MyType WindowsForms).
+    Partial Friend Class MyApplication
+
+        Public Sub New()
+            MyBase.New(Global.Microsoft.VisualBasic.ApplicationServices.AuthenticationMode.Windows)
+            Me.IsSingleInstance = False
+            Me.EnableVisualStyles = True
+            Me.SaveMySettingsOnExit = True
+            Me.ShutdownStyle = Global.Microsoft.VisualBasic.ApplicationServices.ShutdownMode.AfterMainFormCloses
+        End Sub
+
+        Protected Overrides Sub OnCreateMainForm()
+            Me.MainForm = Global.TelroFen.Form1
+        End Sub
+
+        Protected Overrides Sub OnCreateSplashScreen()
+            Me.SplashScreen = Global.TelroFen.SplashScreen1
+        End Sub
+    End Class
+
+End Namespace
