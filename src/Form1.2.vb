@@ -40,6 +40,9 @@ Partial Public Class Form1
         If PrintDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
             ' Copies the user's dialog choices, including any change to duplex, onto the job.
             PrintDocument1.PrinterSettings = PrintDialog1.PrinterSettings
+            ' Mono lays out the job by its default page settings, not by QueryPageSettings, so the
+            ' schedule's full width needs them landscape too.
+            PrintDocument1.DefaultPageSettings.Landscape = True
             Try
                 PrintDocument1.Print()
             Catch ex As Exception
