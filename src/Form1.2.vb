@@ -245,12 +245,7 @@ Partial Public Class Form1
     ''' Switches to the employee view, as ToolStripButton3_Click does to the posts view.
     ''' </summary>
     Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
-        cntScheduleView.Visible = False
-        cntScheduleView.Dock = DockStyle.None
-        cntPostView.Visible = False
-        cntPostView.Dock = DockStyle.None
-        cntEmployeeView.Visible = True
-        cntEmployeeView.Dock = DockStyle.Fill
+        showView(cntEmployeeView)
         cmdPrint.Enabled = False
         cmdNotes.Enabled = False
     End Sub
@@ -258,15 +253,19 @@ Partial Public Class Form1
     ''' Switches to the schedule view; Print and Notes act on its date.
     ''' </summary>
     Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton2.Click
-        cntEmployeeView.Visible = False
-        cntEmployeeView.Dock = DockStyle.None
-        cntPostView.Visible = False
-        cntPostView.Dock = DockStyle.None
-        cntScheduleView.Visible = True
-        cntScheduleView.Dock = DockStyle.Fill
+        showView(cntScheduleView)
         cmdPrint.Enabled = True
         cmdNotes.Enabled = True
         showScheduleOfSelectedDate()
+    End Sub
+    ''' <summary>
+    ''' Shows the view filling the form and hides the other two.
+    ''' </summary>
+    Private Sub showView(ByVal view As SplitContainer)
+        For Each c As SplitContainer In {cntEmployeeView, cntScheduleView, cntPostView}
+            c.Visible = c Is view
+            c.Dock = If(c Is view, DockStyle.Fill, DockStyle.None)
+        Next
     End Sub
     Private Sub showScheduleOfSelectedDate()
         MonthCalendar1_DateChanged(MonthCalendar1, New DateRangeEventArgs(MonthCalendar1.SelectionStart, MonthCalendar1.SelectionEnd))

@@ -22,21 +22,7 @@ Public Class frmManageEmployees
         EM.refreshEmployees()
     End Sub
 
-    Private Sub cmdAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAdd.Click
-        ' Entering the new-entry row starts a new employee.
-        DataGridView1.CurrentCell = DataGridView1.Item(0, DataGridView1.RowCount - 1)
-        DataGridView1.BeginEdit(False)
-    End Sub
-
-    Private Sub cmdEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdEdit.Click
-        DataGridView1.BeginEdit(True)
-    End Sub
-
-    Private Sub cmdRemove_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdRemove.Click
-        ' Each removal shrinks SelectedRows, so the count is read first and index 0 is removed.
-        Dim selSize As Integer = DataGridView1.SelectedRows.Count
-        For i As Integer = 0 To selSize - 1
-            DataGridView1.Rows.Remove(DataGridView1.SelectedRows(0))
-        Next
+    Private Sub gridButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAdd.Click, cmdEdit.Click, cmdRemove.Click
+        gridButtonClicked(DataGridView1, sender)
     End Sub
 End Class
