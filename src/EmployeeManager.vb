@@ -68,16 +68,17 @@ Public Class EmployeeManager
         Try
             If IO.File.Exists(filePath) Then
                 employees = New ArrayList
-                Dim reader As New IO.StreamReader(IO.File.OpenRead(filePath))
-                While Not reader.EndOfStream
-                    ' A line with fewer than five fields throws. The message is shown, and the
-                    ' list keeps only the employees read before that line.
-                    Dim str() As String = reader.ReadLine.Split(vbTab)
-                    Dim e As Employee = New Employee(str(0), str(1), str(2), str(3), str(4))
-                    loadRegularSchedule(e)
-                    loadScheduledEvents(e)
-                    employees.Add(e)
-                End While
+                Using reader As New IO.StreamReader(IO.File.OpenRead(filePath))
+                    While Not reader.EndOfStream
+                        ' A line with fewer than five fields throws. The message is shown, and the
+                        ' list keeps only the employees read before that line.
+                        Dim str() As String = reader.ReadLine.Split(vbTab)
+                        Dim e As Employee = New Employee(str(0), str(1), str(2), str(3), str(4))
+                        loadRegularSchedule(e)
+                        loadScheduledEvents(e)
+                        employees.Add(e)
+                    End While
+                End Using
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -148,19 +149,20 @@ Public Class EmployeeManager
         Try
             If IO.File.Exists(path) Then
                 employee.regularSchedule = New ArrayList
-                Dim reader As New IO.StreamReader(IO.File.OpenRead(path))
-                While Not reader.EndOfStream
-                    Dim st() As String = reader.ReadLine.Split(vbTab)
-                    Dim re As RecurringEvent
-                    ' Files written without the overnight column default it to False.
-                    If (st.Length = 6) Then
-                        re = New RecurringEvent(st(0), st(1), st(2), st(3), st(4), st(5))
-                    Else
-                        re = New RecurringEvent(st(0), st(1), st(2), st(3), st(4), "False")
-                    End If
+                Using reader As New IO.StreamReader(IO.File.OpenRead(path))
+                    While Not reader.EndOfStream
+                        Dim st() As String = reader.ReadLine.Split(vbTab)
+                        Dim re As RecurringEvent
+                        ' Files written without the overnight column default it to False.
+                        If (st.Length = 6) Then
+                            re = New RecurringEvent(st(0), st(1), st(2), st(3), st(4), st(5))
+                        Else
+                            re = New RecurringEvent(st(0), st(1), st(2), st(3), st(4), "False")
+                        End If
 
-                    employee.regularSchedule.Add(re)
-                End While
+                        employee.regularSchedule.Add(re)
+                    End While
+                End Using
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -224,21 +226,22 @@ Public Class EmployeeManager
         Try
             If IO.File.Exists(path) Then
                 employee.scheduledEvents = New ArrayList
-                Dim reader As New IO.StreamReader(IO.File.OpenRead(path))
-                While Not reader.EndOfStream
-                    Dim str() As String = reader.ReadLine.Split(vbTab)
-                    Dim e As NonrecurringEvent
-                    ' Seven fields is the full layout. Six fields lack the overnight flag, and
-                    ' five lack the notes as well.
-                    If (str.Count > 6) Then
-                        e = New NonrecurringEvent(str(0), str(1), str(2), str(3), str(4), str(5), str(6))
-                    ElseIf (str.Count > 5) Then
-                        e = New NonrecurringEvent(str(0), str(1), str(2), str(3), str(4), str(5), "False")
-                    Else
-                        e = New NonrecurringEvent(str(0), str(1), str(2), str(3), str(4), "", "False")
-                    End If
-                    employee.scheduledEvents.Add(e)
-                End While
+                Using reader As New IO.StreamReader(IO.File.OpenRead(path))
+                    While Not reader.EndOfStream
+                        Dim str() As String = reader.ReadLine.Split(vbTab)
+                        Dim e As NonrecurringEvent
+                        ' Seven fields is the full layout. Six fields lack the overnight flag, and
+                        ' five lack the notes as well.
+                        If (str.Count > 6) Then
+                            e = New NonrecurringEvent(str(0), str(1), str(2), str(3), str(4), str(5), str(6))
+                        ElseIf (str.Count > 5) Then
+                            e = New NonrecurringEvent(str(0), str(1), str(2), str(3), str(4), str(5), "False")
+                        Else
+                            e = New NonrecurringEvent(str(0), str(1), str(2), str(3), str(4), "", "False")
+                        End If
+                        employee.scheduledEvents.Add(e)
+                    End While
+                End Using
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -374,12 +377,13 @@ Public Class EmployeeManager
         Try
             If IO.File.Exists(path) Then
                 posts = New ArrayList
-                Dim reader As New IO.StreamReader(IO.File.OpenRead(path))
-                While Not reader.EndOfStream
-                    ' Each line is one post name, blank lines included.
-                    Dim p As post = New post(reader.ReadLine)
-                    posts.Add(p)
-                End While
+                Using reader As New IO.StreamReader(IO.File.OpenRead(path))
+                    While Not reader.EndOfStream
+                        ' Each line is one post name, blank lines included.
+                        Dim p As post = New post(reader.ReadLine)
+                        posts.Add(p)
+                    End While
+                End Using
             End If
         Catch ex As Exception
             MsgBox(ex.Message)

@@ -3,6 +3,8 @@ Partial Public Class Form1
 
     Friend WithEvents lstPosts As System.Windows.Forms.ListBox
     Friend WithEvents cmdNotes As System.Windows.Forms.ToolStripButton
+    ' The page of the print job that PrintPage draws next.
+    Private k As Integer
 
     ''' <summary>
     ''' Refreshes the grid, then uses a notesForm that is never shown just to read the day's notes
@@ -21,12 +23,13 @@ Partial Public Class Form1
         Else
             cmdNotes.BackColor = SystemColors.Control
         End If
-        F = Nothing
+        F.Dispose()
     End Sub
     Private Sub grdScheduleView_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles grdScheduleView.CellClick
         ' The row index is used directly as an index into EM.employees, so the grid rows must stay
-        ' in the same order as that list.
-        Dim F As New Manage_Scheduled_Events_for_Date(EM.employees(grdScheduleView.CurrentRow.Index), MonthCalendar1.SelectionRange.Start)
+        ' in the same order as that list. A column header click has no row (-1) and opens nothing.
+        If e.RowIndex < 0 Then Return
+        Dim F As New Manage_Scheduled_Events_for_Date(EM.employees(e.RowIndex), MonthCalendar1.SelectionRange.Start)
 
         F.ShowDialog()
         ' The dialog may have changed the day's shifts and notes.
@@ -51,10 +54,10 @@ Partial Public Class Form1
         End If
     End Sub
     Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
-        ' Page counter kept across PrintPage calls. It must go back to 0 when each job ends, or
-        ' the next print starts at page 2 and skips the schedule.
-        Static k As Integer
+        ' Page counter kept across PrintPage calls. BeginPrint sets it back to 0 for each job, so
+        ' a job that failed after the first page doesn't start the next one at page 2.
         k += 1
+        Dim titleFont As New Font("Times New Roman", 11, FontStyle.Bold)
         If k = 1 Then
             ' Removes the border and selection highlight so they don't show in the captured image.
             ' The border is restored once the bitmap is drawn.
@@ -63,9 +66,10 @@ Partial Public Class Form1
             ' The grid is captured at a fixed 1002 x 666 size, whatever size it has on screen.
             Dim bm As New Bitmap(1002, 666)
             grdScheduleView.DrawToBitmap(bm, New Rectangle(0, 0, 1002, 666))
-            e.Graphics.DrawString("Schedule for " & MonthCalendar1.SelectionStart.ToShortDateString, New Font("Times New Roman", 11, FontStyle.Bold), Brushes.Black, 450, 10)
+            e.Graphics.DrawString("Schedule for " & MonthCalendar1.SelectionStart.ToShortDateString, titleFont, Brushes.Black, 450, 10)
             e.Graphics.DrawImage(bm, 50, 40)
-            e.Graphics.DrawString("See notes on back", New Font("Times New Roman", 11, FontStyle.Bold), Brushes.Black, 50, 700)
+            bm.Dispose()
+            e.Graphics.DrawString("See notes on back", titleFont, Brushes.Black, 50, 700)
             grdScheduleView.BorderStyle = BorderStyle.FixedSingle
             ' A back page is requested only when the date has notes. With no notes, the job ends
             ' here and the counter resets.
@@ -79,10 +83,14 @@ Partial Public Class Form1
         ElseIf k = 2 Then
             ' Drawn at a point rather than in a rectangle, so the notes wrap only at their own
             ' line breaks.
-            e.Graphics.DrawString(EM.getNotesStringForDate(MonthCalendar1.SelectionStart), New Font("Times New Roman", 11, FontStyle.Bold), Brushes.Black, 50, 50)
+            e.Graphics.DrawString(EM.getNotesStringForDate(MonthCalendar1.SelectionStart), titleFont, Brushes.Black, 50, 50)
             k = Nothing
             e.HasMorePages = False
         End If
+        titleFont.Dispose()
+    End Sub
+    Private Sub PrintDocument1_BeginPrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles PrintDocument1.BeginPrint
+        k = 0
     End Sub
     Private Sub PrintDocument1_QueryPageSettings(ByVal sender As Object, ByVal e As System.Drawing.Printing.QueryPageSettingsEventArgs) Handles PrintDocument1.QueryPageSettings
         ' Every page is landscape, the notes page included.

@@ -40,7 +40,7 @@ Public Class NonrecurringEvent
 
     Private Function getHourStringFromColumn(ByVal i As Integer) As String
         i = i + 6
-        If i > 24 Then i = i - 25
+        If i > 23 Then i = i - 24
         Dim ret As String = ""
         ret = CStr(i) & ":00"
         If ret.Length = 4 Then ret = "0" & ret

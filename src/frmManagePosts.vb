@@ -56,6 +56,8 @@ Public Class frmManagePosts
 
     Private Sub cmdRemove_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdRemove.Click
 
+        ' The uncommitted new-entry row can't be removed, so it leaves the selection first.
+        EM.postListDataBox.Rows(EM.postListDataBox.NewRowIndex).Selected = False
         Dim selSize As Integer = EM.postListDataBox.SelectedRows.Count
 
         ' Each removal shrinks SelectedRows, so the count is read first and index 0 is always

@@ -14,7 +14,9 @@ Module listFormButtons
                 grid.BeginEdit(True)
             Case "cmdRemove"
                 ' Each removal shrinks SelectedRows, so the count is read first and index 0 is
-                ' always removed.
+                ' always removed. The uncommitted new-entry row can't be removed, so it leaves the
+                ' selection first.
+                grid.Rows(grid.NewRowIndex).Selected = False
                 Dim selSize As Integer = grid.SelectedRows.Count
                 For i As Integer = 0 To selSize - 1
                     grid.Rows.Remove(grid.SelectedRows(0))
