@@ -4,7 +4,7 @@ Partial Public Class Form1
     Friend WithEvents lstPosts As System.Windows.Forms.ListBox
     Friend WithEvents cmdNotes As System.Windows.Forms.ToolStripButton
     ' The page of the print job that PrintPage draws next.
-    Private k As Integer
+    Private pageNumber As Integer
 
     ''' <summary>
     ''' Refreshes the grid, then uses a notesForm that is never shown just to read the day's notes
@@ -56,9 +56,9 @@ Partial Public Class Form1
     Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
         ' Page counter kept across PrintPage calls. BeginPrint sets it back to 0 for each job, so
         ' a job that failed after the first page doesn't start the next one at page 2.
-        k += 1
+        pageNumber += 1
         Dim titleFont As New Font("Times New Roman", 11, FontStyle.Bold)
-        If k = 1 Then
+        If pageNumber = 1 Then
             ' Removes the border and selection highlight so they don't show in the captured image.
             ' The border is restored once the bitmap is drawn.
             grdScheduleView.BorderStyle = BorderStyle.None
@@ -76,21 +76,20 @@ Partial Public Class Form1
             If EM.getNotesStringForDate(MonthCalendar1.SelectionStart) <> "" Then
                 e.HasMorePages = True
             Else
-                ' Nothing zeroes an Integer, which resets the counter for the next job.
-                k = Nothing
+                pageNumber = 0
                 e.HasMorePages = False
             End If
-        ElseIf k = 2 Then
+        ElseIf pageNumber = 2 Then
             ' Drawn at a point rather than in a rectangle, so the notes wrap only at their own
             ' line breaks.
             e.Graphics.DrawString(EM.getNotesStringForDate(MonthCalendar1.SelectionStart), titleFont, Brushes.Black, 50, 50)
-            k = Nothing
+            pageNumber = 0
             e.HasMorePages = False
         End If
         titleFont.Dispose()
     End Sub
     Private Sub PrintDocument1_BeginPrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles PrintDocument1.BeginPrint
-        k = 0
+        pageNumber = 0
     End Sub
     Private Sub PrintDocument1_QueryPageSettings(ByVal sender As Object, ByVal e As System.Drawing.Printing.QueryPageSettingsEventArgs) Handles PrintDocument1.QueryPageSettings
         ' Every page is landscape, the notes page included.
