@@ -32,11 +32,10 @@ Public Class frmManagePosts
             Return False
         End If
 
-        row = Nothing
         Return True
     End Function
 
-    Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAdd.Click
+    Private Sub cmdAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAdd.Click
         With EM.postListDataBox
             ' Entering the new-entry row starts a new post.
             .CurrentCell = .Item(0, .RowCount - 1) ' puts us in the last row's edit cell
