@@ -290,28 +290,28 @@ Public Class EmployeeManager
                         ' same hours overwrites the regular one.
                         If Not re.overnight Then
                             If re.dayOfWeek = d.DayOfWeek Then
-                                Dim column_end As Integer = e.getColumnFromHour(re.numStartHour)
+                                Dim column_start As Integer = e.getColumnFromHour(re.numStartHour)
                                 ' The end hour is exclusive, so a shift from 08 to 16 fills the
                                 ' columns for 08 through 15.
-                                Dim column_start As Integer = e.getColumnFromHour(re.numEndHour - 1)
-                                For i As Integer = column_end To column_start
+                                Dim column_end As Integer = e.getColumnFromHour(re.numEndHour - 1)
+                                For i As Integer = column_start To column_end
                                     setStatus(mainScheduleViewDataBox, n, i, re.status_, re.post_.postName, "")
                                 Next
                             End If
                         Else
                             If re.dayOfWeek = d.DayOfWeek Then
-                                Dim column_start1 As Integer = e.getColumnFromHour(re.numStartHour)
+                                Dim column_start As Integer = e.getColumnFromHour(re.numStartHour)
                                 ' An overnight shift fills from its start hour to the last column
                                 ' on its own day. On the following day it fills from the first
                                 ' column to the hour before its end.
-                                Dim column_end1 As Integer = 24
-                                For i As Integer = column_start1 To column_end1
+                                Dim column_end As Integer = 24
+                                For i As Integer = column_start To column_end
                                     setStatus(mainScheduleViewDataBox, n, i, re.status_, re.post_.postName, "")
                                 Next
                             ElseIf ((d.DayOfWeek - re.dayOfWeek) = 1 Or (d.DayOfWeek - re.dayOfWeek) = -6) Then
-                                Dim column_start1 As Integer = 1
-                                Dim column_end1 As Integer = e.getColumnFromHour(re.numEndHour - 1)
-                                For i As Integer = column_start1 To column_end1
+                                Dim column_start As Integer = 1
+                                Dim column_end As Integer = e.getColumnFromHour(re.numEndHour - 1)
+                                For i As Integer = column_start To column_end
                                     setStatus(mainScheduleViewDataBox, n, i, re.status_, re.post_.postName, "")
                                 Next
                             End If
@@ -475,9 +475,9 @@ Public Class EmployeeManager
                                     Next
                                     first = True
                                 End If
-                                Dim column_end As Integer = e.getColumnFromHour(re.numStartHour)
-                                Dim column_start As Integer = e.getColumnFromHour(re.numEndHour - 1)
-                                For i As Integer = column_end To column_start
+                                Dim column_start As Integer = e.getColumnFromHour(re.numStartHour)
+                                Dim column_end As Integer = e.getColumnFromHour(re.numEndHour - 1)
+                                For i As Integer = column_start To column_end
                                     setStatus(postViewDataBox, .Rows.Count - 1, i, re.status_, re.post_.postName, "")
                                 Next
                             End If
@@ -491,9 +491,9 @@ Public Class EmployeeManager
                                     Next
                                     first = True
                                 End If
-                                Dim column_start1 As Integer = 1
-                                Dim column_end1 As Integer = e.getColumnFromHour(re.numEndHour - 1)
-                                For i As Integer = column_start1 To column_end1
+                                Dim column_start As Integer = 1
+                                Dim column_end As Integer = e.getColumnFromHour(re.numEndHour - 1)
+                                For i As Integer = column_start To column_end
                                     setStatus(postViewDataBox, .Rows.Count - 1, i, re.status_, re.post_.postName, "")
                                 Next
                             ElseIf re.dayOfWeek = d.DayOfWeek And re.post_.postName = p Then
@@ -505,9 +505,9 @@ Public Class EmployeeManager
                                     Next
                                     first = True
                                 End If
-                                Dim column_start1 As Integer = e.getColumnFromHour(re.numStartHour)
-                                Dim column_end1 As Integer = 24
-                                For i As Integer = column_start1 To column_end1
+                                Dim column_start As Integer = e.getColumnFromHour(re.numStartHour)
+                                Dim column_end As Integer = 24
+                                For i As Integer = column_start To column_end
                                     setStatus(postViewDataBox, .Rows.Count - 1, i, re.status_, re.post_.postName, "")
                                 Next
                             End If
