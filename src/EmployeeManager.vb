@@ -104,13 +104,13 @@ Public Class EmployeeManager
                 For n As Integer = 0 To (employees.Count - 1)
                     Dim e As Employee = employees(n)
                     Dim strArray() As String = e.getCoreValueArray
-                    employeeDataBox.Rows.Add(strArray.GetValue(0))
+                    employeeDataBox.Rows.Add(strArray(0))
                     ' Rows.Add inserts above the new-entry row, so RowCount - 2 is the row just
                     ' added.
-                    employeeDataBox.Rows(employeeDataBox.RowCount - 2).Cells(1).Value = strArray.GetValue(1)
-                    employeeDataBox.Rows(employeeDataBox.RowCount - 2).Cells(2).Value = strArray.GetValue(2)
-                    employeeDataBox.Rows(employeeDataBox.RowCount - 2).Cells(3).Value = strArray.GetValue(3)
-                    employeeDataBox.Rows(employeeDataBox.RowCount - 2).Cells(4).Value = strArray.GetValue(4)
+                    employeeDataBox.Rows(employeeDataBox.RowCount - 2).Cells(1).Value = strArray(1)
+                    employeeDataBox.Rows(employeeDataBox.RowCount - 2).Cells(2).Value = strArray(2)
+                    employeeDataBox.Rows(employeeDataBox.RowCount - 2).Cells(3).Value = strArray(3)
+                    employeeDataBox.Rows(employeeDataBox.RowCount - 2).Cells(4).Value = strArray(4)
                 Next
             End If
         Catch ex As Exception
@@ -408,44 +408,44 @@ Public Class EmployeeManager
 
     Public Sub refreshPostsListBoxByDate(d As DateTime)
         Try
-            Dim l As New ArrayList
+            Dim postNames As New ArrayList
             ' Collects each post that has a shift on d once, including the morning half of an
             ' overnight shift that started the day before. The names are then sorted as plain
             ' strings.
             For Each e As Employee In employees
                 For Each se As NonrecurringEvent In e.scheduledEvents
                     If Not se.overnight Then
-                        If se.eventDate = d And Not l.Contains(se.post_.postName) Then
-                            l.Add(se.post_.postName)
+                        If se.eventDate = d And Not postNames.Contains(se.post_.postName) Then
+                            postNames.Add(se.post_.postName)
                         End If
                     Else
-                        If se.eventDate = d And Not l.Contains(se.post_.postName) Then
-                            l.Add(se.post_.postName)
-                        ElseIf DateAdd(DateInterval.Day, 1, se.eventDate) = d And Not l.Contains(se.post_.postName) Then
-                            l.Add(se.post_.postName)
+                        If se.eventDate = d And Not postNames.Contains(se.post_.postName) Then
+                            postNames.Add(se.post_.postName)
+                        ElseIf DateAdd(DateInterval.Day, 1, se.eventDate) = d And Not postNames.Contains(se.post_.postName) Then
+                            postNames.Add(se.post_.postName)
                         End If
                     End If
                 Next
                 For Each re As RecurringEvent In e.regularSchedule
                     If Not re.overnight Then
-                        If re.dayOfWeek = d.DayOfWeek And Not l.Contains(re.post_.postName) Then
-                            l.Add(re.post_.postName)
+                        If re.dayOfWeek = d.DayOfWeek And Not postNames.Contains(re.post_.postName) Then
+                            postNames.Add(re.post_.postName)
                         End If
                     Else
-                        If re.dayOfWeek = d.DayOfWeek And Not l.Contains(re.post_.postName) Then
-                            l.Add(re.post_.postName)
-                        ElseIf ((d.DayOfWeek - re.dayOfWeek) = 1 Or (d.DayOfWeek - re.dayOfWeek) = -6) And Not l.Contains(re.post_.postName) Then
-                            l.Add(re.post_.postName)
+                        If re.dayOfWeek = d.DayOfWeek And Not postNames.Contains(re.post_.postName) Then
+                            postNames.Add(re.post_.postName)
+                        ElseIf ((d.DayOfWeek - re.dayOfWeek) = 1 Or (d.DayOfWeek - re.dayOfWeek) = -6) And Not postNames.Contains(re.post_.postName) Then
+                            postNames.Add(re.post_.postName)
                         End If
                     End If
                 Next
             Next
             ' Sorting happens after all employees are scanned, so the list box order does not
             ' depend on employee order.
-            l.Sort()
+            postNames.Sort()
             postsListBox.Items.Clear()
-            For i As Integer = 0 To l.Count - 1
-                postsListBox.Items.Add(l(i))
+            For i As Integer = 0 To postNames.Count - 1
+                postsListBox.Items.Add(postNames(i))
             Next
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -457,23 +457,23 @@ Public Class EmployeeManager
 
         Try
             postViewDataBox.Rows.Clear()
-            ' first gives each employee one row, blanked once, however many of their shifts match
-            ' post p. Employees with no matching shift get no row.
-            Dim first As Boolean = False
+            ' rowAdded gives each employee one row, blanked once, however many of their shifts
+            ' match post p. Employees with no matching shift get no row.
+            Dim rowAdded As Boolean = False
             With postViewDataBox
                 For n As Integer = 0 To (employees.Count - 1)
                     Dim e As Employee = employees(n)
-                    first = False
+                    rowAdded = False
                     For Each re As RecurringEvent In e.regularSchedule
                         If Not re.overnight Then
                             If re.dayOfWeek = d.DayOfWeek And re.post_.postName = p Then
-                                If Not first Then
+                                If Not rowAdded Then
                                     .Rows.Add()
                                     .Item(0, .Rows.Count - 1).Value = (e.title & " " & e.lastName & " (" & e.employeeAlias & ")")
                                     For m As Integer = 1 To 24
                                         setStatus(postViewDataBox, .Rows.Count - 1, m, New Status("!"), "", "")
                                     Next
-                                    first = True
+                                    rowAdded = True
                                 End If
                                 Dim column_start As Integer = e.getColumnFromHour(re.numStartHour)
                                 Dim column_end As Integer = e.getColumnFromHour(re.numEndHour - 1)
@@ -483,13 +483,13 @@ Public Class EmployeeManager
                             End If
                         Else
                             If ((d.DayOfWeek - re.dayOfWeek) = 1 Or (d.DayOfWeek - re.dayOfWeek) = -6) And re.post_.postName = p Then
-                                If Not first Then
+                                If Not rowAdded Then
                                     .Rows.Add()
                                     .Item(0, .Rows.Count - 1).Value = (e.title & " " & e.lastName & " (" & e.employeeAlias & ")")
                                     For m As Integer = 1 To 24
                                         setStatus(postViewDataBox, .Rows.Count - 1, m, New Status("!"), "", "")
                                     Next
-                                    first = True
+                                    rowAdded = True
                                 End If
                                 Dim column_start As Integer = 1
                                 Dim column_end As Integer = e.getColumnFromHour(re.numEndHour - 1)
@@ -497,13 +497,13 @@ Public Class EmployeeManager
                                     setStatus(postViewDataBox, .Rows.Count - 1, i, re.status_, re.post_.postName, "")
                                 Next
                             ElseIf re.dayOfWeek = d.DayOfWeek And re.post_.postName = p Then
-                                If Not first Then
+                                If Not rowAdded Then
                                     .Rows.Add()
                                     .Item(0, .Rows.Count - 1).Value = (e.title & " " & e.lastName & " (" & e.employeeAlias & ")")
                                     For m As Integer = 1 To 24
                                         setStatus(postViewDataBox, .Rows.Count - 1, m, New Status("!"), "", "")
                                     Next
-                                    first = True
+                                    rowAdded = True
                                 End If
                                 Dim column_start As Integer = e.getColumnFromHour(re.numStartHour)
                                 Dim column_end As Integer = 24
@@ -517,13 +517,13 @@ Public Class EmployeeManager
                     For Each se As NonrecurringEvent In e.scheduledEvents
                         If Not se.overnight Then
                             If se.eventDate = d And se.post_.postName = p Then
-                                If Not first Then
+                                If Not rowAdded Then
                                     .Rows.Add()
                                     .Item(0, .Rows.Count - 1).Value = (e.title & " " & e.lastName & " (" & e.employeeAlias & ")")
                                     For m As Integer = 1 To 24
                                         setStatus(postViewDataBox, .Rows.Count - 1, m, New Status("!"), "", "")
                                     Next
-                                    first = True
+                                    rowAdded = True
                                 End If
                                 Dim column_start As Integer = e.getColumnFromHour(se.numStartHour)
                                 Dim column_end As Integer = e.getColumnFromHour(se.numEndHour - 1)
@@ -533,13 +533,13 @@ Public Class EmployeeManager
                             End If
                         Else
                             If se.eventDate = d And se.post_.postName = p Then
-                                If Not first Then
+                                If Not rowAdded Then
                                     .Rows.Add()
                                     .Item(0, .Rows.Count - 1).Value = (e.title & " " & e.lastName & " (" & e.employeeAlias & ")")
                                     For m As Integer = 1 To 24
                                         setStatus(postViewDataBox, .Rows.Count - 1, m, New Status("!"), "", "")
                                     Next
-                                    first = True
+                                    rowAdded = True
                                 End If
                                 Dim column_start As Integer = e.getColumnFromHour(se.numStartHour)
                                 Dim column_end As Integer = 24
@@ -547,13 +547,13 @@ Public Class EmployeeManager
                                     setStatus(postViewDataBox, .Rows.Count - 1, i, se.status_, se.post_.postName, se.notes)
                                 Next
                             ElseIf (DateAdd(DateInterval.Day, 1, se.eventDate) = d) And se.post_.postName = p Then
-                                If Not first Then
+                                If Not rowAdded Then
                                     .Rows.Add()
                                     .Item(0, .Rows.Count - 1).Value = (e.title & " " & e.lastName & " (" & e.employeeAlias & ")")
                                     For m As Integer = 1 To 24
                                         setStatus(postViewDataBox, .Rows.Count - 1, m, New Status("!"), "", "")
                                     Next
-                                    first = True
+                                    rowAdded = True
                                 End If
                                 Dim column_start As Integer = 1
                                 Dim column_end As Integer = e.getColumnFromHour(se.numEndHour - 1)
@@ -649,12 +649,12 @@ Public Class EmployeeManager
         ' This check reads columns 0 and 1 as start and end, whatever startTimeCol and endTimeCol
         ' say. Each earlier row is kept as its "SSEE" string, beside its column 3: the day in the
         ' weekly grid, the date in the dated grid. Only rows on the same day can overlap.
-        Dim cell As New ArrayList
-        Dim day As New ArrayList
+        Dim shiftHours As New ArrayList
+        Dim shiftDays As New ArrayList
         For n As Integer = 0 To (grid.RowCount - 2)
             Dim row As DataGridViewRow = grid.Rows(n)
-            For k As Integer = 0 To cell.Count - 1
-                If day(k) = row.Cells(3).Value.ToString() AndAlso hourIsOverLapped(cell(k), row.Cells(0).Value.ToString().Substring(0, 2) & row.Cells(1).Value.ToString().Substring(0, 2)) Then
+            For k As Integer = 0 To shiftHours.Count - 1
+                If shiftDays(k) = row.Cells(3).Value.ToString() AndAlso hourIsOverLapped(shiftHours(k), row.Cells(0).Value.ToString().Substring(0, 2) & row.Cells(1).Value.ToString().Substring(0, 2)) Then
                     ' Five checked columns means the weekly grid.
                     If numOfCheckedCols = 5 Then
                         MsgBox("Two of your shifts overlap, please correct this mistake and try again.", MsgBoxStyle.Critical)
@@ -666,8 +666,8 @@ Public Class EmployeeManager
                 End If
             Next
 
-            cell.Add(row.Cells(0).Value.ToString().Substring(0, 2) & row.Cells(1).Value.ToString().Substring(0, 2))
-            day.Add(row.Cells(3).Value.ToString())
+            shiftHours.Add(row.Cells(0).Value.ToString().Substring(0, 2) & row.Cells(1).Value.ToString().Substring(0, 2))
+            shiftDays.Add(row.Cells(3).Value.ToString())
 
         Next
         Return True
