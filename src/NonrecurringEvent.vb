@@ -41,8 +41,7 @@ Public Class NonrecurringEvent
     Private Function getHourStringFromColumn(ByVal i As Integer) As String
         i = i + 6
         If i > 23 Then i = i - 24
-        Dim ret As String = ""
-        ret = CStr(i) & ":00"
+        Dim ret As String = CStr(i) & ":00"
         If ret.Length = 4 Then ret = "0" & ret
         Return ret
     End Function

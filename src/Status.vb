@@ -7,8 +7,7 @@ Public Class Status
     Public Sub New(ByVal abbreviation_ As String)
         ' Uppercased so lowercase letters match the tables below; "!" is unchanged. A Nothing
         ' abbreviation makes ToUpper throw.
-        abbreviation = abbreviation_
-        abbreviation = abbreviation.ToUpper()
+        abbreviation = abbreviation_.ToUpper()
         statusColor = getColor()
     End Sub
 
