@@ -25,14 +25,14 @@ Public Class EmployeeManager
         ' RowCount - 2 skips the grid's new-entry row. Empty cells come through as Nothing.
         For n As Integer = 0 To (employeeDataBox.RowCount - 2)
             Dim row As DataGridViewRow = employeeDataBox.Rows(n)
-            Dim e As Employee = New Employee(CType(row.Cells(0).Value, String), CType(row.Cells(1).Value, String), CType(row.Cells(2).Value, String), CType(row.Cells(3).Value, String), CType(row.Cells(4).Value, String))
+            Dim e As Employee = New Employee(row.Cells(0).Value, row.Cells(1).Value, row.Cells(2).Value, row.Cells(3).Value, row.Cells(4).Value)
             employees.Add(e)
         Next
     End Sub
     Public Sub updatePostsFromDataBox()
         posts = New ArrayList
         For n As Integer = 0 To (postListDataBox.RowCount - 2)
-            Dim p As post = New post(CType(postListDataBox.Rows(n).Cells(0).Value, String))
+            Dim p As post = New post(postListDataBox.Rows(n).Cells(0).Value)
             posts.Add(p)
         Next
     End Sub
@@ -123,7 +123,7 @@ Public Class EmployeeManager
             Dim row As DataGridViewRow = regularScheduleDataBox.Rows(n)
             ' The status combo text starts with the status abbreviation, and only that first
             ' character is kept.
-            Dim RE As RecurringEvent = New RecurringEvent(CType(row.Cells(0).Value, String), CType(row.Cells(1).Value, String), CType(row.Cells(2).Value, String).Substring(0, 1), CType(row.Cells(3).Value, String), CType(row.Cells(4).Value, String), CType(row.Cells(5).Value, String))
+            Dim RE As RecurringEvent = New RecurringEvent(row.Cells(0).Value, row.Cells(1).Value, CType(row.Cells(2).Value, String).Substring(0, 1), row.Cells(3).Value, row.Cells(4).Value, row.Cells(5).Value)
             currentEmpolyee.regularSchedule.Add(RE)
         Next
         Dim path As String = getRegularScheduleFilePath(currentEmpolyee)
@@ -198,7 +198,7 @@ Public Class EmployeeManager
             currentEmpolyee.scheduledEvents = New ArrayList
             For n As Integer = 0 To (scheduledEventsDataBox.RowCount - 2)
                 Dim row As DataGridViewRow = scheduledEventsDataBox.Rows(n)
-                Dim SE As NonrecurringEvent = New NonrecurringEvent(CType(row.Cells(0).Value, String), CType(row.Cells(1).Value, String), CType(row.Cells(2).Value, String).Substring(0, 1), CType(row.Cells(3).Value, String), CType(row.Cells(4).Value, String), CType(row.Cells(5).Value, String), CType(row.Cells(6).Value, String))
+                Dim SE As NonrecurringEvent = New NonrecurringEvent(row.Cells(0).Value, row.Cells(1).Value, CType(row.Cells(2).Value, String).Substring(0, 1), row.Cells(3).Value, row.Cells(4).Value, row.Cells(5).Value, row.Cells(6).Value)
                 currentEmpolyee.scheduledEvents.Add(SE)
             Next
         End If
