@@ -11,7 +11,7 @@ Public Class NonrecurringEvent
     Public endHourIndex As Integer
     Public overnight As Boolean
 
-    Public Sub New(ByVal startHour_ As String, ByVal endHour_ As String, ByVal statusAbbreviation As String, ByVal eventDate_ As String, ByVal post__ As String, ByVal notes_ As String, ByVal overnight_ As String)
+    Public Sub New(ByVal startHour_ As String, ByVal endHour_ As String, ByVal statusAbbreviation As String, ByVal eventDate_ As String, ByVal postName_ As String, ByVal notes_ As String, ByVal overnight_ As String)
         startHour = startHour_
         numStartHour = getHourFromString(startHour)
         ' Columns start at 06:00: "06:00" gives 0, and "05:00" wraps from -1 to 23.
@@ -24,7 +24,7 @@ Public Class NonrecurringEvent
         endHourIndex = numEndHour - 7
         If endHourIndex < 0 Then endHourIndex = endHourIndex + 24
         status_ = New Status(statusAbbreviation)
-        post_ = New post(post__)
+        post_ = New post(postName_)
         eventDate = CDate(eventDate_)
         notes = notes_
         ' Boolean.Parse throws unless the text is "True" or "False".

@@ -11,7 +11,7 @@ Public Class RecurringEvent
     Public overnight As Boolean
 
     ' Constructor: Fills class variables with arguments passed in
-    Public Sub New(ByVal startHour_ As String, ByVal endHour_ As String, ByVal statusAbbreviation As String, ByVal dayofweek_ As String, ByVal post__ As String, Optional ByVal overnight_ As String = "False")
+    Public Sub New(ByVal startHour_ As String, ByVal endHour_ As String, ByVal statusAbbreviation As String, ByVal dayofweek_ As String, ByVal postName_ As String, Optional ByVal overnight_ As String = "False")
         startHour = startHour_
         numStartHour = getHourFromString(startHour)
         ' Same column mapping as NonrecurringEvent: "06:00" gives 0, "05:00" wraps to 23.
@@ -23,7 +23,7 @@ Public Class RecurringEvent
         endHourIndex = numEndHour - 7
         If endHourIndex < 0 Then endHourIndex = endHourIndex + 24
         status_ = New Status(statusAbbreviation)
-        post_ = New post(post__)
+        post_ = New post(postName_)
         ' Only full English day names match, in any case; anything else falls through to the
         ' default, Sunday.
         dayOfWeek = getDayOfWeek(dayofweek_)
