@@ -114,16 +114,11 @@ Partial Public Class Form1
         lblStatus.Text = "Click a timeslot you want to edit to view or edit the current events associated."
     End Sub
     ''' <summary>
-    ''' Switches to the posts view. The other containers lose their Fill dock so only the posts
-    ''' panel fills the form. Print and Notes act on the schedule date, so they are disabled here.
+    ''' Switches to the posts view. Print and Notes act on the schedule date, so they are disabled
+    ''' here.
     ''' </summary>
     Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton3.Click
-        cntScheduleView.Visible = False
-        cntScheduleView.Dock = DockStyle.None
-        cntEmployeeView.Visible = False
-        cntEmployeeView.Dock = DockStyle.None
-        cntPostView.Visible = True
-        cntPostView.Dock = DockStyle.Fill
+        showView(cntPostView)
         cmdPrint.Enabled = False
         cmdNotes.Enabled = False
         EM.refreshPostsListBoxByDate(MonthCalendar3.SelectionStart)
