@@ -54,8 +54,9 @@ Partial Public Class Form1
         End If
     End Sub
     Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
-        ' Page counter kept across PrintPage calls. BeginPrint sets it back to 0 for each job, so
-        ' a job that failed after the first page doesn't start the next one at page 2.
+        ' Page counter kept across PrintPage calls. BeginPrint sets it back to 0 for each job, the
+        ' only place it is reset, so a job that failed after the first page doesn't start the next
+        ' one at page 2.
         pageNumber += 1
         Dim titleFont As New Font("Times New Roman", 11, FontStyle.Bold)
         If pageNumber = 1 Then
@@ -72,18 +73,16 @@ Partial Public Class Form1
             e.Graphics.DrawString("See notes on back", titleFont, Brushes.Black, 50, 700)
             grdScheduleView.BorderStyle = BorderStyle.FixedSingle
             ' A back page is requested only when the date has notes. With no notes, the job ends
-            ' here and the counter resets.
+            ' here.
             If EM.getNotesStringForDate(MonthCalendar1.SelectionStart) <> "" Then
                 e.HasMorePages = True
             Else
-                pageNumber = 0
                 e.HasMorePages = False
             End If
         ElseIf pageNumber = 2 Then
             ' Drawn at a point rather than in a rectangle, so the notes wrap only at their own
             ' line breaks.
             e.Graphics.DrawString(EM.getNotesStringForDate(MonthCalendar1.SelectionStart), titleFont, Brushes.Black, 50, 50)
-            pageNumber = 0
             e.HasMorePages = False
         End If
         titleFont.Dispose()
