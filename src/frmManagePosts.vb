@@ -35,35 +35,12 @@ Public Class frmManagePosts
         Return True
     End Function
 
-    Private Sub cmdAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAdd.Click
-        With EM.postListDataBox
-            ' Entering the new-entry row starts a new post.
-            .CurrentCell = .Item(0, .RowCount - 1) ' puts us in the last row's edit cell
-            ' only the first column editable but if more add to cell selection
-            .BeginEdit(False)
-
-        End With
-
-    End Sub
-
-    Private Sub cmdEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdEdit.Click
-
-        ' True selects the existing text in the current cell.
-        EM.postListDataBox.BeginEdit(True)
-
+    Private Sub gridButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAdd.Click, cmdEdit.Click
+        gridButtonClicked(EM.postListDataBox, sender)
     End Sub
 
     Private Sub cmdRemove_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdRemove.Click
-
-        ' The uncommitted new-entry row can't be removed, so it leaves the selection first.
-        EM.postListDataBox.Rows(EM.postListDataBox.NewRowIndex).Selected = False
-        Dim selSize As Integer = EM.postListDataBox.SelectedRows.Count
-
-        ' Each removal shrinks SelectedRows, so the count is read first and index 0 is always
-        ' removed.
-        For i As Integer = 0 To selSize - 1
-            EM.postListDataBox.Rows.Remove(EM.postListDataBox.SelectedRows(0))
-        Next
+        gridButtonClicked(EM.postListDataBox, sender)
         EM.postListDataBox.Rows(0).Selected = True
     End Sub
 

@@ -1,6 +1,5 @@
 ''' <summary>
-''' The Add, Edit and Remove buttons of the forms that edit a list in a grid. They act on the grid as
-''' those of frmManagePosts do on its own.
+''' The Add, Edit and Remove buttons of the forms that edit a list in a grid.
 ''' </summary>
 Module listFormButtons
     Public Sub gridButtonClicked(ByVal grid As DataGridView, ByVal button As ToolStripItem)
